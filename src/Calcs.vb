@@ -97,7 +97,7 @@ Module Calcs
 
         Status("Starting")
         StartRun()
-        If Ier Then PostError(2) : Exit Sub
+        If Ier Then PostError(2, "") : Exit Sub
 
         ' Old output files are removed before the new ones are opened.
         KillFiles()
@@ -1035,7 +1035,7 @@ traget:
             Case 0
                 ' Closed first in case it is still open from an earlier run.
                 FileClose(14)
-                FileOpen(14, "C:\P8_UserFiles\" & Efile(2), OpenMode.Output)
+                FileOpen(14, WorkDirectory & Efile(2), OpenMode.Output)
                 Etmax = 0
                 Write(14, "Date")
                 Write(14, "TimeHrs")

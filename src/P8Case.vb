@@ -170,13 +170,13 @@ errhandler:
         ' Static values keep the last saved case name and backup path between calls, so a restore
         ' (io other than 0) reads back whatever the last io = 0 call wrote.
         Static BackupCase As String = UserDirectory & Header.CaseFile
-        Static CopyBackupCase As String = "C:\P8_UserFiles\P8_backup.p8b"
+        Static CopyBackupCase As String = WorkDirectory & BackupFile
 
         Ier = False
 
         If io = 0 Then
             BackupCase = Header.CaseFile
-            CopyBackupCase = "C:\P8_UserFiles\\P8_backup.p8b"
+            CopyBackupCase = WorkDirectory & BackupFile
             CaseSave(CopyBackupCase) : If Ier Then GoTo errhandler
         Else
             HasRun = False

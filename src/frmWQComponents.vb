@@ -19,6 +19,8 @@ Partial Public Class frmWQComponents
   ' WQ Components form
   '***************************************************************
 
+  Private hlpTopic As String = "wq_components.htm"
+
   Public WithEvents TextBox45 As System.Windows.Forms.TextBox
   Public WithEvents TextBox46 As System.Windows.Forms.TextBox
   Public WithEvents TextBox47 As System.Windows.Forms.TextBox

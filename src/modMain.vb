@@ -17,8 +17,9 @@ Module modMain
     Public UserDirectory As String ' for save case as
     ''' <summary>
     ''' Ends with a separator so that file names such as DefaultFile can be joined to it directly.
+    ''' The environment variable P8_WORKDIR, where it is set, names another folder in its place.
     ''' </summary>
-    Public Const WorkDirectory As String = "C:\P8_UserFiles\"
+    Public ReadOnly WorkDirectory As String = If(Environ("P8_WORKDIR") = "", "C:\P8_UserFiles\", Environ("P8_WORKDIR").TrimEnd("\"c, "/"c) & IO.Path.DirectorySeparatorChar)
     ''' <summary>
     ''' Appended directly to the application folder path, so it begins with a separator.
     ''' </summary>

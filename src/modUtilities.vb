@@ -264,7 +264,7 @@ L0:
         Try
             iy = Year(dd)
             im = Month(dd)
-            id = Day(dd)
+            id = Microsoft.VisualBasic.DateAndTime.Day(dd)
         Catch
             ' All three parts are zero if the date cannot be split.
             iy = 0
