@@ -210,7 +210,7 @@ Partial Public Class frmParent
                 ChDir(Directory)
                 ' The control file lists bare file names, so the converter has to run with
                 ' Directory as the current folder.
-                TempString = Chr(34) & Directory & "precconv.exe " & Chr(34) & ExtractFile(PrecConvPrograminput2File)
+                TempString = Chr(34) & Directory & "precconv.exe" & Chr(34) & " " & ExtractFile(PrecConvPrograminput2File)
                 ' With Wait set and a 2000 ms timeout, Shell returns 0 only if the converter exits
                 ' within that time. Otherwise it returns the process ID, which counts as a failure
                 ' below.

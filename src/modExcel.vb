@@ -32,7 +32,7 @@ Module modExcel
         If IsNothing(XlApp) Then
             Dim clsid As New Guid("00024500-0000-0000-C000-000000000046") ' Excel.Application
             ' This always starts a new Excel process rather than attaching to one already open.
-            XlApp = Activator.CreateInstance(System.Runtime.InteropServices.Marshal.GetTypeFromCLSID(clsid))
+            XlApp = CreateObject("Excel.Application")
             ' References from an earlier instance cannot belong to the new process, so all three
             ' are reset and reopened below.
             Wko = Nothing : Wkc = Nothing : Wkb = Nothing

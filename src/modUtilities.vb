@@ -152,7 +152,7 @@ L0:
     'Does a sheet exist?
     Public Function SheetExists(ByRef ShtName As String) As Boolean
         On Error Resume Next
-        Dim Sht As Double
+        Dim Sht As Object
         Sht = ExcelGlobal_definst.ActiveWorkbook.Sheets(ShtName)
 
         If Err.Number = 0 Then SheetExists = True Else SheetExists = False
