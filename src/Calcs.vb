@@ -1014,7 +1014,8 @@ traget:
     End Function
 
     Public Sub SaveTraced(ByVal io As Integer)
-        Static dhcmd As New OleDb.OleDbCommand
+        ' Not created: nothing uses it, and Mono's OleDb command fails when it is finalized.
+        Static dhcmd As OleDb.OleDbCommand
 
         SaveTraced_ASCII(io)
 

@@ -124,11 +124,12 @@ Public Class frmDesign
 
         dt = New DataTable
         dt.Clear()
-        Me.dgListDesign.DataSource = dt
-        Me.dgListDesign.Show()
         For I = 1 To 5
             dt.Columns.Add()
         Next I
+        ' Bound once its columns are there: Mono's grid does not take up columns added later.
+        Me.dgListDesign.DataSource = dt
+        Me.dgListDesign.Show()
         ' Column headers are hidden; this first data row serves as the header and is frozen below.
         dr = dt.NewRow
         dr(0) = "Iteration"

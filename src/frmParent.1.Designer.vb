@@ -922,7 +922,7 @@ Partial Class frmParent
         '
         Me.dgCase.AllowUserToAddRows = False
         Me.dgCase.AllowUserToDeleteRows = False
-        Me.dgCase.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dgCase.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.dgCase.BackgroundColor = System.Drawing.SystemColors.Window
         Me.dgCase.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgCase.Dock = System.Windows.Forms.DockStyle.Fill

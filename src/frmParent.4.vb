@@ -123,9 +123,10 @@ Partial Public Class frmParent
         Dim Header As clsHeader
 
         With dgCase
-            .DataSource = DataTable
             DataTable.Columns.Add("Label")
             DataTable.Columns.Add("Value")
+            ' Bound once its columns are there: Mono's grid does not take up columns added later.
+            .DataSource = DataTable
             Header = P8Case.Header
 
             With Header
@@ -349,9 +350,14 @@ Partial Public Class frmParent
     ''' The explorer is filled only after a run, since before that there are no results to list.
     ''' </summary>
     Private Sub tabExplore_Click(sender As System.Object, e As System.EventArgs) Handles tabExplore.Enter
-        If HasRun Then
+        ' Mono raises Enter again when FillTable selects the grid inside this tab, so a fill
+        ' under way is not started over.
+        Static Filling As Boolean
+        If HasRun And Not Filling Then
+            Filling = True
             Populate()
             FillTable()
+            Filling = False
         End If
     End Sub
 

@@ -38,7 +38,12 @@ Partial Public Class frmParent
         ' The table is bound before its columns and rows are added, and the grid shows them
         ' through the binding.
         dgOutput.DataSource = Dset
-
+        ' Mono's grid does not take up columns added to a table it is bound to, so the table is
+        ' bound again as each column is added.
+        AddHandler Dset.Columns.CollectionChanged, Sub()
+                                                       dgOutput.DataSource = Nothing
+                                                       dgOutput.DataSource = Dset
+                                                   End Sub
 
         Select Case Jstat
             Case 2

@@ -128,9 +128,9 @@ L0:
     Public Sub Status(ByRef msg As String)
         With frmParent
             If msg = "Ready" Then
-                .lblStatus.BackColor = ColorTranslator.FromOle(&H8000000B)
+                .lblStatus.BackColor = SystemColors.InactiveBorder
             Else
-                .lblStatus.BackColor = ColorTranslator.FromOle(&H8000000E)
+                .lblStatus.BackColor = SystemColors.HighlightText
             End If
             .lblStatus.Text = msg
             ' Update repaints the label at once, so the message shows before any long work that

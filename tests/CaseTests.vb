@@ -1,0 +1,41 @@
+Imports P8
+
+<Collection("Program")>
+Public Class CaseTests
+
+    <Fact>
+    Public Sub StartShowsTheDefaultCaseSummaryWithoutAnyMessage()
+        Assert.Empty(ProgramFixture.StartDialogs)
+        ProgramFixture.Run(Sub()
+                               Dim rows = ProgramFixture.Main.dgCase.Rows.Cast(Of DataGridViewRow)
+                               Assert.Contains(rows, Function(r) CStr(r.Cells(1).Value) = modMain.DefaultFile)
+                           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedCaseReadsBackTheSame()
+        Dim first = ProgramFixture.WorkFolder & "first.p8c", second = ProgramFixture.WorkFolder & "second.p8c"
+        ProgramFixture.Run(Sub()
+                               P8Case.CaseRead(ProgramFixture.WorkFolder & modMain.DemoFile)
+                               P8Case.CaseSave(first)
+                               P8Case.CaseInit()
+                               P8Case.CaseRead(first)
+                               Assert.False(modMain.Ier)
+                               P8Case.CaseSave(second)
+                           End Sub)
+        Assert.Equal(IO.File.ReadAllText(first), IO.File.ReadAllText(second))
+    End Sub
+
+    <Theory>
+    <InlineData("P8_default.p8c")>
+    <InlineData("P8_demo.p8c")>
+    Public Sub ShippedCaseRunsToAPositiveTssRemoval(ByVal file As String)
+        Dim shown = ProgramFixture.Run(Sub()
+                                           P8Case.CaseRead(ProgramFixture.WorkFolder & file)
+                                           ProgramFixture.Main.mnuRunModel.PerformClick()
+                                           Assert.True(modMain.HasRun)
+                                           Assert.True(P8Case.Device(0).Removal(modMain.TSSvar) > 0)
+                                       End Sub)
+        Assert.Empty(shown)
+    End Sub
+End Class
