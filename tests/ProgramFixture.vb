@@ -12,12 +12,12 @@ Public Class ProgramFixture
     Public Shared ReadOnly Answers As New Queue(Of String)
     Public Shared ReadOnly Dialogs As New List(Of String)
     Public Shared StartDialogs As List(Of String)
+    Public Shared Main As P8.frmParent
     Private Shared Invoker As Control
     Private Shared Watcher As System.Windows.Forms.Timer
 
     Public Sub New()
         Environment.SetEnvironmentVariable("P8_WORKDIR", WorkFolder)
-        Environment.SetEnvironmentVariable("MONO_IOMAP", "all")
         ' The test runner, not P8.exe, is the entry program here, so the install files (and the
         ' converters' stand-ins) are laid into the work folder from beside P8.exe, as StartUp does
         ' from beside the program.
@@ -40,13 +40,18 @@ Public Class ProgramFixture
         ui.IsBackground = True
         ui.Start()
         ready.WaitOne()
-        StartDialogs = Run(Sub() Main.Show())
+        ' Default forms are kept one set a thread, so the main window is taken on the program's.
+        StartDialogs = Run(Sub()
+                               Main = P8.My.MyProject.Forms.frmParent
+                               Main.Show()
+                           End Sub)
     End Sub
 
     ''' <summary>Runs the action on the program's thread; returns the messages it showed.</summary>
     Public Shared Function Run(ByVal action As Action) As List(Of String)
         Dialogs.Clear()
         Invoker.Invoke(action)
+        Answers.Clear()
         Return New List(Of String)(Dialogs)
     End Function
 
@@ -58,11 +63,6 @@ Public Class ProgramFixture
         Return Run(Sub() item.PerformClick())
     End Function
 
-    Public Shared ReadOnly Property Main As P8.frmParent
-        Get
-            Return P8.My.MyProject.Forms.frmParent
-        End Get
-    End Property
 
     Private Shared Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
@@ -78,8 +78,11 @@ Public Class ProgramFixture
             End If
             Dim answer = Answers.Dequeue()
             If f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" Then
-                ' A file dialog: the answer is the file's name.
-                controls.OfType(Of ComboBox)()(1).Text = answer
+                ' A file dialog: the answer is the file's name, or "name|n" to choose filter entry n
+                ' (1-based) in the file-type box first.
+                Dim parts = answer.Split("|"c)
+                If parts.Length > 1 Then controls.OfType(Of ComboBox)()(0).SelectedIndex = CInt(parts(1)) - 1
+                controls.OfType(Of ComboBox)()(1).Text = parts(0)
                 buttons.First(Function(b) b.Text = "Open" OrElse b.Text = "Save").Click.Invoke()
             ElseIf buttons.Any(Function(b) b.Text = answer) Then
                 buttons.First(Function(b) b.Text = answer).Click.Invoke()
