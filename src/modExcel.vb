@@ -176,8 +176,9 @@ Module modExcel
             If Ier Then Exit Sub
             ' Mode 1 shows the file in Notepad; any other mode here shows it in the text box.
             If OutputMode = 1 Then ViewFileNotepad(file) Else ViewFileTextBox(file)
-            'whether file is viewed in notepad or not, kill it
-            Kill(file)
+            ' Kill the file, except Notepad's: Mono's Shell returns before Notepad has read it. The
+            ' next listing of this sheet replaces it.
+            If OutputMode <> 1 Then Kill(file)
         End If
         Status("Ready")
     End Sub

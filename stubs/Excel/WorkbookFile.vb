@@ -25,8 +25,14 @@ Namespace Microsoft.Office.Interop.Excel
         Private ReadOnly DateForms() As String = {"M/d/yyyy", "M/d/yyyy H:mm", "M/d/yyyy H:mm:ss", "M/d/yyyy h:mm tt", "M/d/yyyy h:mm:ss tt",
                                                  "yyyy-M-d", "yyyy-M-d H:mm", "yyyy-M-d H:mm:ss", "yyyy-M-dTH:mm:ss"}
 
+        ''' <summary>The full file name; an existing file is found whatever the case of its name, as on Windows.</summary>
         Friend Function FullName(ByVal file As String) As String
-            Return Path.GetFullPath(file)
+            Dim full As String = Path.GetFullPath(file), folder As String = Path.GetDirectoryName(full)
+            If IO.File.Exists(full) OrElse Not IO.Directory.Exists(folder) Then Return full
+            For Each f As String In IO.Directory.GetFiles(folder)
+                If String.Equals(f, full, StringComparison.OrdinalIgnoreCase) Then Return f
+            Next
+            Return full
         End Function
 
         Friend Function ReadText(ByVal file As String) As String
