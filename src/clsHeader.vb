@@ -57,6 +57,7 @@ Public Class clsHeader
             StormFile = .StormFile
             Maxloop = .Maxloop
             Facv = .Facv
+            Airtoff = .Airtoff
             Mhr = .Mhr
             Mit = .Mit
             Ermax = .Ermax

@@ -93,6 +93,7 @@ Friend Class frmGeneral
         WithStmt.Mit = CInt(ToVal(1, txtMIT.Text))
         WithStmt.Ermax = ToVal(1, txtContinuity.Text)
         WithStmt.Mhr = CInt(ToVal(1, txtTimeStep.Text))
+        WithStmt.RcBreakPoint = ToVal(1, txtBreakPoint.Text)
         WithStmt = Nothing
         ' If the copy is invalid, Header keeps its previous values, but the form's edits stay in
         ' HeaderSelected.

@@ -33,7 +33,7 @@ Friend Class frmWatersheds
         HandleTextBoxes(Panel1)
 	End Sub
 
-	Private Sub Toolbar1_ButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnAdd.Click, btnCancel.Click, btnClear.Click, btnDelete.Click, btnHelp.Click, btnDuplicate.Click, btnOK.Click, btnList.Click
+	Private Sub Toolbar1_ButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnAdd.Click, btnCancel.Click, btnClear.Click, btnDelete.Click, btnHelp.Click, btnDuplicate.Click, btnOK.Click, btnList.Click, ToolStripButton1.Click
 		Dim Button As System.Windows.Forms.ToolStripItem = eventSender
 		' Dispatch is by caption, so a button's Text must match its Case string exactly.
 		Select Case Button.Text
@@ -80,7 +80,7 @@ Friend Class frmWatersheds
 			Case "Clear"
                 Dim ButtonPressed As MsgBoxResult = MsgBox("Clear All Input Values for Selected Watershed?", MsgBoxStyle.YesNo)
                 If ButtonPressed = MsgBoxResult.Yes Then
-                    WatershedSelected.Init()
+                    Watershed(Iwat).Init()
                     UpdateCombos()
                     AssignValues()
                     HasRun = False

@@ -39,9 +39,29 @@ Public Class EditorTests
                                            Assert.Equal(P8Case.Header.Title, f.txtTitle.Text)
                                            f.txtTitle.Text = "Edited title"
                                            f.txtPasses.Text = "3"
+                                           f.txtBreakPoint.Text = "0.5"
                                            f.mnOK.PerformClick()
                                            Assert.Equal("Edited title", P8Case.Header.Title)
                                            Assert.Equal(3, P8Case.Header.Maxloop)
+                                           Assert.Equal(0.5, P8Case.Header.RcBreakPoint)
+                                       End Sub)
+        Assert.Empty(shown)
+    End Sub
+
+    <Fact>
+    Public Sub GeneralAirTemperatureOffsetMovesTheRunsDailyTemperatures()
+        ReadCase(modMain.DemoFile)
+        Dim first As Double
+        Dim shown = ProgramFixture.Run(Sub()
+                                           ProgramFixture.Main.mnuRunModel.PerformClick()
+                                           first = Calcs.Tempf(1)
+                                           Dim f = P8.My.MyProject.Forms.frmGeneral
+                                           f.Show()
+                                           f.txtAirTemp.Text = "-1.5"
+                                           f.mnOK.PerformClick()
+                                           Assert.Equal(-1.5, P8Case.Header.Airtoff)
+                                           ProgramFixture.Main.mnuRunModel.PerformClick()
+                                           Assert.Equal(first - 1.5, Calcs.Tempf(1), 6)
                                        End Sub)
         Assert.Empty(shown)
     End Sub
@@ -72,6 +92,28 @@ Public Class EditorTests
                                            Assert.Equal(12.5, P8Case.Watershed(1).Warea)
                                        End Sub)
         Assert.Empty(shown)
+    End Sub
+
+    <Fact>
+    Public Sub WatershedsClearAnsweredYesShowsDefaultsAndNoKeepsTheWatershed()
+        ReadCase(modMain.DemoFile)
+        Dim f As P8.frmWatersheds = Nothing
+        Dim name As String = Nothing
+        ProgramFixture.Run(Sub()
+                               f = P8.My.MyProject.Forms.frmWatersheds
+                               f.Show()
+                               name = f.txtName.Text
+                           End Sub)
+        Assert.Empty(ProgramFixture.Click(f.ToolStripButton1, "No"))
+        ProgramFixture.Run(Sub() Assert.Equal(name, f.txtName.Text))
+        Assert.Empty(ProgramFixture.Click(f.ToolStripButton1, "Yes"))
+        ProgramFixture.Run(Sub()
+                               Dim defaults As New clsWatershed
+                               defaults.Init()
+                               Assert.Equal(defaults.Wlab, f.txtName.Text)
+                               Assert.Equal(CStr(defaults.Warea), f.txtArea.Text)
+                           End Sub)
+        ProgramFixture.Click(f.btnCancel, "Yes")
     End Sub
 
     <Fact>
