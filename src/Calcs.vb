@@ -515,7 +515,8 @@ issue:
 
         If Not (Header.StormFile = "") Then
 
-            Dprecip = Dfirst
+            ' With no start given, the loop starts before any date and reads from the file's start.
+            If Dfirst = DateMissing Then Dprecip = Date.MinValue Else Dprecip = Dfirst
             Try
                 FileOpen(1, UserDirectory & Header.StormFile, OpenMode.Input)
             Catch

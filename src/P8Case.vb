@@ -536,7 +536,8 @@ Testd:
         Ier = True
         PostError(0, "")
 
-        fext = UCase(Microsoft.VisualBasic.Right(infilE, 3))
+        ' The extension's first three letters: .xls, .xlsm and .xlsx all give XLS.
+        fext = UCase(Microsoft.VisualBasic.Left(Mid(System.IO.Path.GetExtension(infilE), 2), 3))
         If fext = "XLS" Or fext = "CSV" Then
             With XlApp
                 If WorkbookIsOpen(ExtractFile(infilE)) Then

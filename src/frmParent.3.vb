@@ -708,9 +708,9 @@ L0:
 
 
     Sub CopyTraced(ByVal sN As String)
-        'copy traced data back to output workbook
+        'copy traced data back to the template workbook
         Dim st As String
-        ' The output workbook sheet is "Traced" + sN and the charts workbook sheet is sN, e.g.
+        ' The template workbook sheet is "Traced" + sN and the charts workbook sheet is sN, e.g.
         ' "inflows" copies Wkc "inflows" into Wkb "Tracedinflows". Excel sheet names ignore case,
         ' so ViewSheet("tracedinflows") finds it.
         st = "Traced" + sN

@@ -366,8 +366,8 @@ Partial Public Class frmParent
     End Sub
 
     Private Sub tscmbDevice_Click(sender As System.Object, e As System.EventArgs) Handles cmbDevice.SelectedIndexChanged
-        ' The combo index is zero-based and maps to a device through Idind.
-        Jdev = Idind(cmbDevice.SelectedIndex)
+        ' The combo index is zero-based and maps to a device through IdevM, as Populate fills it.
+        Jdev = IdevM(cmbDevice.SelectedIndex)
         FillTable()
     End Sub
 
@@ -403,11 +403,11 @@ Partial Public Class frmParent
     End Sub
 
     ''' <summary>
-    ''' This handler is wired to Click, so the table is refilled on each click of the decimals
-    ''' control.
+    ''' The table is refilled whenever the decimals value changes, by the arrows or typed in. The
+    ''' value is also set while the form is built, before there are results to fill it with.
     ''' </summary>
-    Private Sub NumericUpDown1_ValueChanged_1(sender As System.Object, e As System.EventArgs) Handles numDecimals.Click
-        FillTable()
+    Private Sub NumericUpDown1_ValueChanged_1(sender As System.Object, e As System.EventArgs) Handles numDecimals.ValueChanged
+        If HasRun Then FillTable()
     End Sub
 
     Private Sub btnCopy_Click(sender As System.Object, e As System.EventArgs) Handles btnCopy.Click

@@ -421,8 +421,7 @@ KeepGoing2:
                 ' File number 1 is fixed, so no other file may be open under that number when
                 ' saving.
                 FileOpen(1, s, OpenMode.Output)
-                ' WriteLine writes the text enclosed in quotation marks, not as plain text.
-                WriteLine(1, txtOutput.Text)
+                Print(1, txtOutput.Text)
                 FileClose(1)
                 MsgBox("File: " & s & " Saved")
             End If

@@ -95,7 +95,7 @@ Partial Public Class frmParent
             DateFinished = Nothing
             Try
                 LoadExcel()
-                If Ier Then Exit Sub
+                If Ier Then FileClose(1) : Exit Sub
                 XlApp.Workbooks.Open(NOAAPrecipFileName)
 
                 mxls = XlApp.ActiveWorkbook
@@ -105,6 +105,7 @@ Partial Public Class frmParent
                 If TempString <> "DATE_HR" And TempString <> "DATE" And TempString <> "DATE_HOUR" Then
                     MsgBox("Invalid Precipitation File Format")
                     mxls.Close()
+                    FileClose(1)
                     Exit Sub
                 End If
 
@@ -319,7 +320,7 @@ Partial Public Class frmParent
         Try
 
             LoadExcel()
-            If Ier Then Exit Sub
+            If Ier Then FileClose(1) : Exit Sub
             XlApp.Workbooks.Open(tmpFile)
 
 
@@ -328,6 +329,7 @@ Partial Public Class frmParent
             If TempString <> "DATE" Then
                 MsgBox("Invalid Temperature File Format")
                 mxls.Close()
+                FileClose(1)
                 mxls = Nothing
                 Exit Sub
             End If

@@ -136,8 +136,11 @@ Module modOutput
             If TraceStep > 0 Then
                 With frmParent
                     .CopyTraced("Precip")
+                    Call SheetCopy("TracedPrecip")
                     .CopyTraced("Inflows")
+                    Call SheetCopy("TracedInflows")
                     .CopyTraced("Outflows")
+                    Call SheetCopy("TracedOutflows")
                 End With
             End If
             Call ListOneFile("Climate.prn", "DailyClimate")

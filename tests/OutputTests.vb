@@ -74,7 +74,7 @@ Public Class OutputTests
     <Fact>
     Public Sub ListAllInWorkbookModeIsSavedToTheChosenFile()
         Dim file = Work & "all_output.xlsm"
-        RunDemo()
+        RunDemo("mnuRunTracedHourly")
         Try
             Assert.Empty(ProgramFixture.Click(ProgramFixture.Main.mnuOutput_Workbook))
             Assert.Empty(ProgramFixture.Click(ProgramFixture.Main.mnuListAll, "OK"))
@@ -86,6 +86,25 @@ Public Class OutputTests
         For Each sheet In {"DailyClimate", "Hydraulics", "Inputs", "Statistics", "Info"}
             Assert.Contains("[" & sheet & "]", text, StringComparison.OrdinalIgnoreCase)
         Next
+        ' The traced sheets hold the traced hours of June.
+        For Each sheet In {"TracedPrecip", "TracedInflows", "TracedOutflows"}
+            Dim at = text.IndexOf("[" & sheet & "]", StringComparison.OrdinalIgnoreCase)
+            Assert.True(at >= 0, sheet)
+            Assert.Contains("#2002-06-", text.Substring(at).Split(New String() {vbCrLf & "["}, StringSplitOptions.None)(0))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SummaryShowsTheRemovalAndBalanceErrorsAsPercentages()
+        RunDemo()
+        Assert.Empty(ProgramFixture.Click(ProgramFixture.Main.SummaryToolStripMenuItem))
+        ProgramFixture.Run(Sub()
+                               Dim d = P8Case.Device(0), percent = Function(x As Double) (x / 100).ToString("0.0%", Globalization.CultureInfo.InvariantCulture)
+                               Dim lines = ProgramFixture.Main.txtOutput.Lines
+                               Assert.EndsWith(" " & percent(d.Removal(modMain.TSSvar)), lines.First(Function(l) l.StartsWith("Overall TSS Removal(%)")))
+                               Assert.EndsWith(" " & percent(d.BalanceError(0)), lines.First(Function(l) l.StartsWith("Water Balance Error(%)")))
+                               Assert.EndsWith(" " & percent(d.BalanceError(modMain.TSSvar)), lines.First(Function(l) l.StartsWith("TSS Mass Balance Error (%)")))
+                           End Sub)
     End Sub
 
     <Fact>
@@ -112,8 +131,8 @@ Public Class OutputTests
     End Sub
 
     <Fact>
-    Public Sub ExportedWatershedsImportBackFromXlsAndCsv()
-        Dim xls = Work & "sheds.xls", csv = Work & "sheds.csv"
+    Public Sub ExportedWatershedsImportBackFromWorkbooksAndCsv()
+        Dim csv = Work & "sheds.csv"
         Dim expected As String = Nothing
         Dim Sheds As Func(Of String) = Function() String.Join(";", Enumerable.Range(1, P8Case.Nwatersheds).Select(Function(i) P8Case.Watershed(i).Wlab & "=" & P8Case.Watershed(i).Warea & ">" & P8Case.Watershed(i).Jdev))
         Dim Scramble As Action = Sub()
@@ -126,10 +145,12 @@ Public Class OutputTests
                                P8Case.CaseRead(Work & modMain.DemoFile)
                                expected = Sheds()
                            End Sub)
-        Assert.Equal({"Watershed Data Exported to File: " & xls}, Texts(ProgramFixture.Click(ProgramFixture.Main.mnuWatershedsExport, xls)))
-        ProgramFixture.Run(Scramble)
-        Assert.Equal({"Watershed data imported from file: " & xls}, Texts(ProgramFixture.Click(ProgramFixture.Main.mnuWatershedsImport, xls)))
-        ProgramFixture.Run(Sub() Assert.Equal(expected, Sheds()))
+        For Each book In {Work & "sheds.xls", Work & "sheds.xlsm", Work & "sheds.xlsx"}
+            Assert.Equal({"Watershed Data Exported to File: " & book}, Texts(ProgramFixture.Click(ProgramFixture.Main.mnuWatershedsExport, book)))
+            ProgramFixture.Run(Scramble)
+            Assert.Equal({"Watershed data imported from file: " & book}, Texts(ProgramFixture.Click(ProgramFixture.Main.mnuWatershedsImport, book)))
+            ProgramFixture.Run(Sub() Assert.Equal(expected, Sheds()))
+        Next
 
         ' A comma-separated file carries the marker in A1 and one watershed a row from row 2.
         ProgramFixture.Run(Sub()
@@ -187,6 +208,33 @@ Public Class OutputTests
                                Assert.Equal({11.0, 22.0}, {Calcs.Tempf(1) - P8Case.Header.Airtoff, Calcs.Tempf(2) - P8Case.Header.Airtoff})
                                Assert.Equal(33.0, Calcs.Tempf(32) - P8Case.Header.Airtoff)
                            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SheetsWithoutADateHeaderAreRefusedAndLeaveNoFileOpen()
+        Dim sheet = Work & "nodate.xls"
+        IO.File.WriteAllLines(sheet, {"EXCEL STAND-IN WORKBOOK", "[Bad]", "A1 ""Title""", "A2 ""WHEN""", "B2 ""VALUE"""})
+        Assert.Equal({"Invalid Precipitation File Format"}, Texts(ProgramFixture.Click(ProgramFixture.Main.mnuTranslatePrecipFile, sheet & "|1", Work & "nodate.pcp")))
+        Assert.Empty(ProgramFixture.Click(ProgramFixture.Main.mnuSaveCaseAs, Work & "after_precip.p8c"))
+        Assert.Equal({"Invalid Temperature File Format"}, Texts(ProgramFixture.Click(ProgramFixture.Main.mnuTranslateTemperature, sheet, Work & "nodate.tmp")))
+        Assert.Empty(ProgramFixture.Click(ProgramFixture.Main.mnuSaveCaseAs, Work & "after_temperature.p8c"))
+        Assert.True(IO.File.Exists(Work & "after_temperature.p8c"))
+    End Sub
+
+    <Fact>
+    Public Sub RunWithOnlyAStopDateStartsAtTheFilesFirstDate()
+        Dim removal As Double
+        Dim shown = ProgramFixture.Run(Sub()
+                                           P8Case.CaseRead(Work & modMain.DemoFile)
+                                           P8Case.Header.Dstop = #6/30/2002#
+                                           ProgramFixture.Main.mnuRunModel.PerformClick()
+                                           Assert.True(modMain.HasRun)
+                                           removal = P8Case.Device(0).Removal(modMain.TSSvar)
+                                           P8Case.Header.Dstart = Calcs.DatePrecipMin
+                                           ProgramFixture.Main.mnuRunModel.PerformClick()
+                                           Assert.Equal(removal, P8Case.Device(0).Removal(modMain.TSSvar))
+                                       End Sub)
+        Assert.Empty(shown)
     End Sub
 
     <Fact>
@@ -286,14 +334,38 @@ Public Class OutputTests
                                    cmb.SelectedIndex = cmb.Items.Count - 1
                                    Assert.True(main.dgOutput.Rows.Count > 0)
                                Next
+                               ' The mass balance report; a change of the decimals refills it.
+                               main.cmbReport.SelectedIndex = 1
                                main.numDecimals.Value = 3
-                               GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.numDecimals, {EventArgs.Empty})
+                               Assert.Matches("^-?[0-9]+[.,][0-9]{3}$", CStr(main.dgOutput.DataSource.Rows(1)(1)))
                                Dim table = main.dgOutput.DataSource
                                main.btnTranspose.PerformClick()
                                Assert.Equal(table.Columns.Count, main.dgOutput.DataSource.Rows.Count)
                                Assert.Equal(table.Rows.Count, main.dgOutput.DataSource.Columns.Count)
                                main.btnCopy.PerformClick()
                                Assert.False(String.IsNullOrEmpty(Clipboard.GetText()))
+                           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExploreDeviceBoxShowsTheMassBalanceOfTheRestrictedDevice()
+        RunDemo()
+        ProgramFixture.Run(Sub()
+                               ' Output restricted to the second device in network order.
+                               Dim target = modMain.Idind(2)
+                               For i = 1 To P8Case.Ndevices
+                                   P8Case.Device(i).UsedSaved = (i = target)
+                               Next
+                               Dim main = ProgramFixture.Main
+                               main.TabControl1.SelectedTab = main.tabOutput
+                               main.TabControl1.SelectedTab = main.tabExplore
+                               main.cmbReport.SelectedIndex = 1
+                               Assert.Equal(P8Case.Device(target).DLab, CStr(main.cmbDevice.SelectedItem))
+                               Dim reduction As Object = Nothing
+                               For Each r In main.dgOutput.DataSource.Rows
+                                   If CStr(r(0)) = "Load Reduction %" Then reduction = r(2)
+                               Next
+                               Assert.Equal(Format(P8Case.Device(target).Removal(modMain.TSSvar), "0.0"), reduction)
                            End Sub)
     End Sub
 
@@ -309,6 +381,6 @@ Public Class OutputTests
                                Assert.Equal(text, Clipboard.GetText())
                            End Sub)
         Assert.Equal({"File: " & file & " Saved"}, Texts(ProgramFixture.Click(ProgramFixture.Main.tbSave, file)))
-        Assert.Contains(text.Trim(), IO.File.ReadAllText(file))
+        Assert.Equal(text, IO.File.ReadAllText(file))
     End Sub
 End Class

@@ -174,30 +174,30 @@ Namespace Microsoft.Office.Interop.Excel
             v = Store(v)
             If sh.Data.TryGetValue(k, cl) Then
                 cl.Value = v
-                If v Is Nothing AndAlso cl.Align Is Nothing Then sh.Data.Remove(k)
+                If v Is Nothing AndAlso cl.Bare() Then sh.Data.Remove(k)
             ElseIf v IsNot Nothing Then
                 sh.Data(k) = New Cell With {.Value = v}
             End If
         End Sub
 
-        ''' <summary>Empties the values and keeps the alignment.</summary>
+        ''' <summary>Empties the values and keeps the alignment and number format.</summary>
         Public Sub ClearContents()
             For Each k As Long In Sheet.KeysIn(R1, C1, R2, C2)
                 Dim cl As Cell = Sheet.Data(k)
                 cl.Value = Nothing
-                If cl.Align Is Nothing Then Sheet.Data.Remove(k)
+                If cl.Bare() Then Sheet.Data.Remove(k)
             Next
         End Sub
 
-        ''' <summary>Empties values and alignment.</summary>
+        ''' <summary>Empties values, alignment and number format.</summary>
         Public Sub Clear()
             For Each k As Long In Sheet.KeysIn(R1, C1, R2, C2)
                 Sheet.Data.Remove(k)
             Next
         End Sub
 
-        ''' <summary>Copies values and alignment to the block of the same size at Destination's
-        ''' top-left cell; without a destination, keeps the range for PasteSpecial.</summary>
+        ''' <summary>Copies values, alignment and number format to the block of the same size at
+        ''' Destination's top-left cell; without a destination, keeps the range for PasteSpecial.</summary>
         Public Sub Copy(Optional ByVal Destination As Object = Nothing)
             If Destination Is Nothing Then
                 Sheet.Book.App.Clipboard = Me

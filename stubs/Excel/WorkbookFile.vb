@@ -5,6 +5,7 @@
 '     [Index]                          starts a sheet, in sheet order
 '     width A 12.5                     a column width
 '     name TitleBlock A1:I6            a name defined on the sheet
+'     format C33 0.0%                  a cell's number format (a .NET custom format)
 '     A1 "Case"                        a cell: "text" (a quote inside doubled), a number,
 '     B2 12.5                          #yyyy-MM-dd HH:mm:ss# for a date (time optional),
 '     C3 #2001-01-01 13:00:00#         or TRUE / FALSE
@@ -98,6 +99,11 @@ Namespace Microsoft.Office.Interop.Excel
                     Case "name"
                         Dim p() As String = rest.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
                         sh.Names(p(0)) = sh.Cells.Range(p(1))
+                    Case "format"
+                        Dim p() As String = rest.Split(New Char() {" "c}, 2)
+                        Dim rc() As Integer = ParseCell(p(0)), cl As Cell = Nothing
+                        If Not sh.Data.TryGetValue(Worksheet.Key(rc(0), rc(1)), cl) Then cl = New Cell : sh.Data(Worksheet.Key(rc(0), rc(1))) = cl
+                        cl.Format = p(1).Trim()
                     Case Else
                         Dim rc() As Integer = ParseCell(head)
                         If rc Is Nothing Then Throw New COMException("Workbook text, line " & n & ": " & raw)
@@ -136,6 +142,9 @@ Namespace Microsoft.Office.Interop.Excel
                 Next
                 For Each kv As KeyValuePair(Of String, Range) In sh.Names
                     sb.Append("name " & kv.Key & " " & Address(kv.Value) & vbCrLf)
+                Next
+                For Each k As Long In sh.Data.Keys.OrderBy(Function(x) x)
+                    If sh.Data(k).Format IsNot Nothing Then sb.Append("format " & ColumnName(CInt(k Mod 32768)) & (k \ 32768) & " " & sh.Data(k).Format & vbCrLf)
                 Next
                 For Each k As Long In sh.Data.Keys.OrderBy(Function(x) x)
                     Dim v As Object = sh.Data(k).Value
@@ -244,7 +253,7 @@ Namespace Microsoft.Office.Interop.Excel
                             If k > u.C2 Then room = s.Length
                             If s.Length > room Then w(c) += s.Length - room
                         ElseIf pass = 2 AndAlso Not TypeOf v Is String Then
-                            Dim s As String = Fitted(v, w(c))
+                            Dim s As String = If(cl.Format IsNot Nothing AndAlso TypeOf v Is Double, CDbl(v).ToString(cl.Format, Inv), Fitted(v, w(c)))
                             text(r - u.R1, c - u.C1) = s
                             w(c) = Math.Max(w(c), s.Length)
                         End If

@@ -3,13 +3,20 @@ Imports System.Runtime.InteropServices
 
 Namespace Microsoft.Office.Interop.Excel
 
-    ''' <summary>One cell's content: a value (Double, String, Date or Boolean) and its alignment.</summary>
+    ''' <summary>One cell's content: a value (Double, String, Date or Boolean), its alignment and
+    ''' its number format (a .NET custom format such as "0.0%").</summary>
     Friend Class Cell
         Friend Value As Object
         Friend Align As Object
+        Friend Format As String
 
         Friend Function Clone() As Cell
-            Return New Cell With {.Value = Value, .Align = Align}
+            Return New Cell With {.Value = Value, .Align = Align, .Format = Format}
+        End Function
+
+        ''' <summary>True when the cell keeps nothing once its value is gone.</summary>
+        Friend Function Bare() As Boolean
+            Return Align Is Nothing AndAlso Format Is Nothing
         End Function
     End Class
 
