@@ -749,8 +749,8 @@ issue:
     End Function
     Public Sub SaveTraced_ASCII(ByVal io As Integer)
 
-        ' Static initializers run once, so Hp and Hp2 are sized by the Nvar in effect at the first
-        ' call, and the arrays keep their contents between calls.
+        ' The arrays keep their contents between calls; io = 0 sizes Hp and Hp2 again for the
+        ' current Nvar.
         Static DyExcel(0 To 36600, 0 To 7) As Object
         Static Hp(0 To 36600, 0 To 8 + 2 * Nvar) As Object
         Static Hp2(0 To 36600, 0 To 8 + 2 * Nvar) As Object
@@ -768,6 +768,8 @@ issue:
 
             Case 0
 
+                ReDim Hp(0 To 36600, 0 To icols0 + 2 * Nvar)
+                ReDim Hp2(0 To 36600, 0 To icols0 + 2 * Nvar)
                 If TraceStep = 1 Then
                     DyExcel(0, 1) = "CumDays"
                     DyExcel(0, 2) = "Month"
@@ -827,7 +829,7 @@ issue:
 traget:
                 ' Recording stops silently once the 36600-row arrays fill.
                 If ip1 >= 36600 Then Exit Sub 'time
-                ip1 = ip1 + NdevM
+                ip1 = ip1 + 1
 
                 DyExcel(ip1, 0) = DateTimeCurrent
 
