@@ -19,7 +19,7 @@ Public Module P8Case
 
     Public Sub CaseTest()
         Dim fname As String
-        fname = UserDirectory & "test*.p8c"
+        fname = UserDirectory & "test.p8c"
         CaseInit()
         CaseSave(fname)
         CaseRead(fname)
@@ -33,28 +33,33 @@ Public Module P8Case
     Public Sub CaseSave(ByVal fN As String)
         Dim i As Integer
         Ier = False
-        FileOpen(1, fN, OpenMode.Output)
-        Header.Save(1)
-        WriteLine(1, "ET & Snowmelt Values")
-        EtSnow.Save(1)
-        WriteLine(1, Ndevices, "Devices")
-        For i = 1 To Ndevices
-            Device(i).Save(1)
-        Next
-        WriteLine(1, Nwatersheds, "Watersheds")
-        For i = 1 To Nwatersheds
-            Watershed(i).Save(1)
-        Next
-        WriteLine(1, Header.ParticleFile)
-        WriteLine(1, Nparticles, "Particles", ParticleTitle)
-        For i = 1 To Nparticles
-            Particle(i).Save(1)
-        Next
-        WriteLine(1, Ncomponents, "Components", ComponentTitle)
-        For i = 1 To Ncomponents
-            Component(i).Save(1)
-        Next
-        FileClose(1)
+        Try
+            FileOpen(1, fN, OpenMode.Output)
+            Header.Save(1)
+            WriteLine(1, "ET & Snowmelt Values")
+            EtSnow.Save(1)
+            WriteLine(1, Ndevices, "Devices")
+            For i = 1 To Ndevices
+                Device(i).Save(1)
+            Next
+            WriteLine(1, Nwatersheds, "Watersheds")
+            For i = 1 To Nwatersheds
+                Watershed(i).Save(1)
+            Next
+            WriteLine(1, Header.ParticleFile)
+            WriteLine(1, Nparticles, "Particles", ParticleTitle)
+            For i = 1 To Nparticles
+                Particle(i).Save(1)
+            Next
+            WriteLine(1, Ncomponents, "Components", ComponentTitle)
+            For i = 1 To Ncomponents
+                Component(i).Save(1)
+            Next
+            FileClose(1)
+        Catch
+            FileClose(1)
+            Ier = True
+        End Try
     End Sub
 
     Public Sub CaseRead(ByVal fN As String)
@@ -205,12 +210,12 @@ errhandler:
 
         For iwindex = 1 To Nwatersheds
             With Watershed(iwindex)
+                j = 0
                 If .Wlab <> "" Then
                     If .Jperc > 0 Then
                         ' Percolation may only go to a device of type 7.
                         If Device(.Jperc).IdType <> 7 Then PostError(1, .Wlab & " - Percolates to a device that is not an aquifer: " & Device(.Jperc).DLab)
                     End If
-                    j = 0
                     For i = 1 To Ndev
                         ' A watershed is kept only if its outflow or percolation device is among
                         ' the ordered devices.
@@ -284,10 +289,10 @@ errhandler:
         Dim OkEtSnow As Boolean, OkHeader As Boolean
         PostError(0, "")
         Ier = False
-        OkEtSnow = EtSnow.IsValid()
-        OkHeader = Header.IsValid()
         CheckUsed()
         CheckDevices()
+        OkEtSnow = EtSnow.IsValid()
+        OkHeader = Header.IsValid()
         CheckWatersheds()
         CheckParticles()
         CheckComponents()
@@ -547,6 +552,12 @@ Testd:
                 End If
                 Try
                     .Workbooks.Open(infilE, ReadOnly:=True)
+                Catch
+                    MsgBox("Unable to open file: " & infilE)
+                    ok = False
+                    Return ok
+                End Try
+                Try
                     If fext = "CSV" Then
                         vers = UCase(Trim(.Sheets(1).range("a1").value))
                         If vers = "P8-V3.X" Then Ier = False
@@ -594,7 +605,7 @@ Testd:
                         Device(Ndevices).DLab = vinc
                         Device(Ndevices).IdType = 5
                         Watershed(iwindex).Jdev = Ndevices
-                        Watershed(iwindex).Jperc = 0
+                        Watershed(iwindex).Jperc = LookupDeviceNumber(vin, objParam.Offset(irD, 3).value, True)
                         PostError(1, "Watershed: " & vin & " outflow device: " & vinc & " not found in current case; pipe device " & vinc & " created.")
                     Else
                         Watershed(iwindex).Jdev = LookupDeviceNumber(vin, objParam.Offset(irD, 2).value, True)

@@ -228,6 +228,7 @@ Handles Me.KeyPress
             ' UserDirectory is joined directly to the name, so it must end with "\", as the Save
             ' As and Read handlers ensure.
             P8Case.CaseSave(UserDirectory & Header.CaseFile)
+            If Ier Then MsgBox("File Not Saved")
         End If
         UpdateMenu()
     End Sub
@@ -245,6 +246,7 @@ Handles Me.KeyPress
                 Str = .FileName
                 Header.CaseFile = modUtilities.ExtractFile(Str)
                 P8Case.CaseSave(Str)
+                If Ier Then GoTo L0
                 ' The trailing "\" is required because paths are built by plain concatenation.
                 UserDirectory = modUtilities.ExtractPath(Str) & "\"
                 UpdateMenu()
