@@ -1331,13 +1331,17 @@ Public Class clsDevice
                 CqwDay(K) = 0
             Else
                 y = DyHr(0, 12)
+                X = DyDay(0, 12)
                 ' Quickflow concentrations are floored at 0.001, including when there was no
                 ' outflow.
                 If y > 0 Then
                     CqwHr(K) = MAx(DyHr(K, 12) / y, 0.001)
-                    CqwDay(K) = MAx(DyDay(K, 12) / y, 0.001)
                 Else
                     CqwHr(K) = 0.001
+                End If
+                If X > 0 Then
+                    CqwDay(K) = MAx(DyDay(K, 12) / X, 0.001)
+                Else
                     CqwDay(K) = 0.001
                 End If
             End If
@@ -1360,7 +1364,7 @@ Public Class clsDevice
     End Sub
     Public Sub CalcVariableConcs()
         Dim K As Integer
-        For K = 1 To P8Case.Ncomponents
+        For K = P8Case.Nparticles + 1 To P8Case.Nparticles + P8Case.Ncomponents
             CLast(K) = VariableConc(K)
         Next K
     End Sub
@@ -1379,7 +1383,7 @@ Public Class clsDevice
     End Function
     Public Sub Cload(ByVal kk As Integer, ByVal j As Integer)
         Dim I As Integer
-        For I = 0 To Nchoices
+        For I = 0 To UBound(W)
             W(I) = 0
         Next I
         If Nint = 0 Then Exit Sub
