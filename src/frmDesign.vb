@@ -212,10 +212,11 @@ Public Class frmDesign
                     Me.dgListDesign.DataSource = Nothing
                     Exit Sub
                 End If
+                Exit Sub
             End If
 
 
-            If iSavedScaleFactor <> 0.0 Then '    save last scale factor
+            If iSavedScaleFactor <> 0.0 Or fSolFactor <> 0.0 Then '    save last scale factor
 
                 ' iSavedScaleFactor holds log10 of the total scale, and the device already carries
                 ' the previous total. So only the difference is applied: going from 0.5 to 0.8
