@@ -63,7 +63,8 @@ Friend Class frmGeneral
     End Sub
 
     ''' <summary>
-    ''' Empty text and text CDate cannot parse both store DateMissing, with no error raised.
+    ''' Empty text and text CDate cannot parse both store DateMissing; text that cannot be parsed
+    ''' also counts an error.
     ''' </summary>
     Public Sub CheckDate(ByRef txt As String, ByRef dd As Date)
         If txt = "" Then
@@ -73,6 +74,7 @@ Friend Class frmGeneral
                 dd = CDate(txt)
             Catch
                 dd = DateMissing
+                PostError(1, "Invalid date: " & txt)
             End Try
         End If
     End Sub
