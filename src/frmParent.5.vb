@@ -218,7 +218,7 @@ KeepGoing:
                                 Else
                                     dr(j) = Format(D1.CS(j), Form1)
                                 End If
-                                If j = 6 And i <= Nparticles Then GoTo KeepGoing2 'skip toprange count for particles
+                                If j = 6 And IVar(i) <= Nparticles Then GoTo KeepGoing2 'skip toprange count for particles
                             Next
                         End If
 KeepGoing2:
@@ -462,11 +462,11 @@ KeepGoing2:
         ' The output name swaps the last three characters for "p8c", for example "old.cas" becomes
         ' "old.p8c"; any existing file of that name is deleted first.
         fout = Mid(fil, 1, Len(fil) - 3) & "p8c"
-        If FileExists(fout) Then Kill(fout)
+        If FileExists(drct & "\" & fout) Then Kill(drct & "\" & fout)
         ' The command line passes bare file names, so the converter resolves them against this
         ' working directory.
         ChDir(drct)
-        cmdc = Chr(34) & Directory & "convert.exe" & Chr(34) & " " & fil & " " & fout
+        cmdc = Chr(34) & Directory & "convert.exe" & Chr(34) & " " & Chr(34) & fil & Chr(34) & " " & Chr(34) & fout & Chr(34)
 
         ' With wait set to True and a 1000 ms timeout, Shell returns 0 only if convert.exe
         ' finished within that time; otherwise it returns a process ID and the translation takes
