@@ -8,6 +8,8 @@ Public Class frmSensit
     ''' </summary>
     Dim rP(76, 40) As Double 'WK[1,1-6]
     Dim cP(76, 40) As Double 'WK[4,1-6]
+    ' Impervious fractions held before a clamped change, so the reset call can put them back.
+    Dim FimpSaved As New Dictionary(Of clsWatershed, Double())
     Dim HelpTopic As String = "Run_procedures.htm"
 
     Private Sub frmSensit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -16,12 +18,12 @@ Public Class frmSensit
         SensitivityMode = True
         With lbDevices
             .Items.Clear()
+            .SelectionMode = SelectionMode.MultiExtended
             For i As Integer = 1 To Ndev
                 .Items.Add(Device(Idind(i)).DLab)
                 .SetSelected(i - 1, Device(Idind(i)).Used)
             Next i
-            .SelectedIndex = 0
-            .SelectionMode = SelectionMode.MultiExtended
+            If .SelectedIndex < 0 Then .SelectedIndex = 0
         End With
         With lbVariables
             .Items.Clear()
@@ -274,19 +276,30 @@ Public Class frmSensit
                         wtshd.Warea = wtshd.Warea * factO
                         aset = wtshd.Warea
                     Case 2 'imperv fraction
-                        wtshd.Fimp(1) = wtshd.Fimp(1) * factO
-                        wtshd.Fimp(2) = wtshd.Fimp(2) * factO
-                        aset = wtshd.Fimp(1) + wtshd.Fimp(2)
-                        If aset + wtshd.IndirectImperv > 1 Then
-                            factOr = aset
-                            aset = 1 - wtshd.IndirectImperv
-                            ' If the two impervious fractions plus the indirect impervious
-                            ' fraction would pass 1, both are scaled by the same ratio so the
-                            ' total is exactly 1 - IndirectImperv. For example, 0.5 and 0.3 times
-                            ' 1.25 give 0.625 and 0.375; with IndirectImperv 0.1 the limit is 0.9,
-                            ' so they become 0.5625 and 0.3375.
-                            wtshd.Fimp(1) = wtshd.Fimp(1) * aset / factOr
-                            wtshd.Fimp(2) = wtshd.Fimp(2) * aset / factOr
+                        If FimpSaved.ContainsKey(wtshd) Then
+                            ' A clamped pair is put back to the values held before the change.
+                            wtshd.Fimp(1) = FimpSaved(wtshd)(0)
+                            wtshd.Fimp(2) = FimpSaved(wtshd)(1)
+                            FimpSaved.Remove(wtshd)
+                            aset = wtshd.Fimp(1) + wtshd.Fimp(2)
+                        Else
+                            Dim f1 As Double = wtshd.Fimp(1)
+                            Dim f2 As Double = wtshd.Fimp(2)
+                            wtshd.Fimp(1) = wtshd.Fimp(1) * factO
+                            wtshd.Fimp(2) = wtshd.Fimp(2) * factO
+                            aset = wtshd.Fimp(1) + wtshd.Fimp(2)
+                            If aset + wtshd.IndirectImperv > 1 Then
+                                FimpSaved(wtshd) = New Double() {f1, f2}
+                                factOr = aset
+                                aset = 1 - wtshd.IndirectImperv
+                                ' If the two impervious fractions plus the indirect impervious
+                                ' fraction would pass 1, both are scaled by the same ratio so the
+                                ' total is exactly 1 - IndirectImperv. For example, 0.5 and 0.3 times
+                                ' 1.25 give 0.625 and 0.375; with IndirectImperv 0.1 the limit is 0.9,
+                                ' so they become 0.5625 and 0.3375.
+                                wtshd.Fimp(1) = wtshd.Fimp(1) * aset / factOr
+                                wtshd.Fimp(2) = wtshd.Fimp(2) * aset / factOr
+                            End If
                         End If
                     Case 3 'Depression storage
                         wtshd.Depres(1) = wtshd.Depres(1) * factO
