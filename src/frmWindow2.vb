@@ -2,7 +2,7 @@ Public Class frmWindow2
     Private Sub frmWindow2_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Me.Show()
         Populate()
-        Ier = False
+        Ier = True
         SetTips(Me)
     End Sub
 
@@ -86,14 +86,16 @@ Public Class frmWindow2
     ''' </summary>
     Private Sub SetAll(ByVal io As Boolean)
         Dim i, k, n As Integer
-        n = Nparticles
-        For i = 1 To n
-            lbParticles.SetSelected(i - 1, io)
-        Next i
-        k = Ncomponents
-        For i = 1 To k
-            lbComponents.SetSelected(i - 1, io)
-        Next i
+        If Not TraceWindow Then
+            n = Nparticles
+            For i = 1 To n
+                lbParticles.SetSelected(i - 1, io)
+            Next i
+            k = Ncomponents
+            For i = 1 To k
+                lbComponents.SetSelected(i - 1, io)
+            Next i
+        End If
         n = Ndevices
         For i = 1 To n
             lbDevices.SetSelected(i - 1, io)
