@@ -1199,7 +1199,7 @@ writeout:
                 txt(j, 4) = c.Dy(0, OutflowTerm) * 12.1 / Nint
                 txt(j, 5) = c.Dy(0, OutflowTerm)
                 For k = 1 To Nvar
-                    txt(j, 5 + k) = c.Removal(IVar(k))
+                    txt(j, 5 + k) = c.FWMConc(IVar(k), OutflowTerm)
                 Next
                 c = Nothing
             End If
@@ -1495,6 +1495,10 @@ writeout:
                     d(4) = c1.Vzero(2)
                     c1.LookupArea(d(4))
                     d(3) = c1.AMean
+                Else
+                    For j = 3 To 7
+                        d(j) = 0
+                    Next
                 End If
                 d(1) = 0
                 d(2) = 0
