@@ -38,4 +38,15 @@ Public Class CaseTests
                                        End Sub)
         Assert.Empty(shown)
     End Sub
+
+    <Fact>
+    Public Sub RunStopsOnAnInvalidGeneralInput()
+        Dim shown = ProgramFixture.Run(Sub()
+                                           P8Case.CaseRead(ProgramFixture.WorkFolder & modMain.DemoFile)
+                                           P8Case.Header.Facv = 0
+                                           ProgramFixture.Main.mnuRunModel.PerformClick()
+                                           Assert.False(modMain.HasRun)
+                                       End Sub)
+        Assert.Contains(shown, Function(s) s.Contains("Precip Scale Factor = 0"))
+    End Sub
 End Class

@@ -49,6 +49,19 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub GeneralCountsADateItCannotReadAsAnError()
+        ReadCase(modMain.DemoFile)
+        Dim shown = ProgramFixture.Run(Sub()
+                                           Dim f = P8.My.MyProject.Forms.frmGeneral
+                                           f.Show()
+                                           f.txtStartDate.Text = "not a date"
+                                           f.mnOK.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        Assert.Contains(shown, Function(s) s.Contains("Invalid date: not a date"))
+    End Sub
+
+    <Fact>
     Public Sub GeneralAirTemperatureOffsetMovesTheRunsDailyTemperatures()
         ReadCase(modMain.DemoFile)
         Dim first As Double

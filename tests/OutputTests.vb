@@ -166,6 +166,13 @@ Public Class OutputTests
                            End Sub)
         Assert.Equal({"Watershed data imported from file: " & csv}, Texts(ProgramFixture.Click(ProgramFixture.Main.mnuWatershedsImport, csv)))
         ProgramFixture.Run(Sub() Assert.Equal(expected, Sheds()))
+
+        ' A workbook that cannot be opened closes none of the program's own.
+        Dim bad = Work & "bad.xls", books = 0
+        IO.File.WriteAllText(bad, "PK" & ChrW(0))
+        ProgramFixture.Run(Sub() books = modExcel.XlApp.Workbooks.Count)
+        Assert.Equal({"Unable to open file: " & bad}, Texts(ProgramFixture.Click(ProgramFixture.Main.mnuWatershedsImport, bad)))
+        ProgramFixture.Run(Sub() Assert.Equal(books, modExcel.XlApp.Workbooks.Count))
     End Sub
 
     <Fact>
@@ -285,9 +292,19 @@ Public Class OutputTests
         RunDemo()
         Assert.Empty(ProgramFixture.Click(ProgramFixture.Main.mnuRunSensitivity))
         Dim form As frmSensit = Nothing
-        ProgramFixture.Run(Sub() form = P8.My.MyProject.Forms.frmSensit)
+        Dim shed As clsWatershed = Nothing
+        ProgramFixture.Run(Sub()
+                               form = P8.My.MyProject.Forms.frmSensit
+                               Dim used = Enumerable.Range(1, modMain.Ndev).Count(Function(i) P8Case.Device(modMain.Idind(i)).Used)
+                               Assert.True(used > 1)
+                               Assert.Equal(used, form.lbDevices.SelectedItems.Count)
+                               ' A 25% rise takes these fractions past 1, so the change is clamped.
+                               shed = P8Case.Watershed(modMain.Iwind(1))
+                               shed.Fimp(1) = 0.6 : shed.Fimp(2) = 0.3 : shed.IndirectImperv = 0
+                           End Sub)
         Assert.Empty(ProgramFixture.Click(form.btnRun))
         ProgramFixture.Run(Sub()
+                               Assert.Equal({0.6, 0.3}, {shed.Fimp(1), shed.Fimp(2)})
                                Assert.Equal("Done", form.tbTesting.Text)
                                Assert.Contains("SENSITIVITY ANALYSIS FOR VARIABLE", ProgramFixture.Main.txtOutput.Text)
                                Assert.Contains("watershed area", ProgramFixture.Main.txtOutput.Text)
@@ -321,6 +338,23 @@ Public Class OutputTests
                                Next
                                view.Close()
                            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TracedRunWithMoreVariablesThanTheOneBefore()
+        For Each count In {1, 10}
+            ProgramFixture.Run(Sub()
+                                   P8Case.CaseRead(Work & modMain.DemoFile)
+                                   P8Case.Header.Dstart = #6/1/2002# : P8Case.Header.Dstop = #6/30/2002#
+                                   For i = P8Case.Ncomponents + 1 To count
+                                       P8Case.Component(i).CopyFrom(P8Case.Component(1))
+                                       P8Case.Component(i).Clab = "Copy" & i
+                                   Next
+                                   P8Case.Ncomponents = count
+                               End Sub)
+            Assert.Empty(ProgramFixture.Click(ProgramFixture.Main.mnuRunTracedHourly, "OK"))
+            ProgramFixture.Run(Sub() Assert.True(modMain.HasRun))
+        Next
     End Sub
 
     <Fact>
