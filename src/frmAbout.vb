@@ -28,7 +28,7 @@ Public Class frmAbout
 
     End Sub
 
-    Private Sub btHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHelp.Click
+    Private Sub btnHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         GetHelpTopic(Me, "introduction.htm")
     End Sub
 

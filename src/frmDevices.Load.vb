@@ -14,7 +14,7 @@ Partial Friend Class frmDevices
     Public WithEvents Label60 As System.Windows.Forms.Label
     Public WithEvents Label63 As System.Windows.Forms.Label
 
-    Private Sub frmDevForm_load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDevices_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
         NErrors = 0
         Call CaseBackup(0)

@@ -6,7 +6,7 @@ Partial Public Class frmParent
 #Region "Startup/Shutdown"
 
     ' the Parent form loaded
-    Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmParent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' set up the text items
         Text = "  Version 3.5"
@@ -417,7 +417,7 @@ L0:
 #End Region
 
 #Region "Run"
-    Private Sub btnRun_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRun.Click
+    Private Sub btnRun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRun.Click
         RunTraced(0)
     End Sub
     Private Sub mnuRunTracedDaily_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRunTracedDaily.Click
@@ -521,7 +521,7 @@ L0:
         UpdateMenu()
     End Sub
 
-    Private Sub mnuETShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuETSnow.Click
+    Private Sub mnuETSnow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuETSnow.Click
         frmETSnow.ShowDialog()
         UpdateMenu()
     End Sub
@@ -605,7 +605,7 @@ L0:
 
 #Region "Lists"
 
-    Sub mnnListAll_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuListAll.Click
+    Sub mnuListAll_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuListAll.Click
         ' Guard against a direct call, because the menu item is visible only in workbook mode.
         If OutputMode <> 2 Then
             MsgBox("This routine runs only if output is directed to an excel workbook")

@@ -310,7 +310,7 @@ Partial Public Class frmParent
         TabControl1.SelectTab("tabinfo")
     End Sub
 
-    Private Sub btHelp_Click(sender As System.Object, e As System.EventArgs) Handles btnHelp.Click
+    Private Sub btnHelp_Click(sender As System.Object, e As System.EventArgs) Handles btnHelp.Click
         GetHelpTopic(Me, "introduction.htm")
     End Sub
 
@@ -365,13 +365,13 @@ Partial Public Class frmParent
         TabControl1.SelectTab("tabinfo")
     End Sub
 
-    Private Sub tscmbDevice_Click(sender As System.Object, e As System.EventArgs) Handles cmbDevice.SelectedIndexChanged
+    Private Sub cmbDevice_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbDevice.SelectedIndexChanged
         ' The combo index is zero-based and maps to a device through IdevM, as Populate fills it.
         Jdev = IdevM(cmbDevice.SelectedIndex)
         FillTable()
     End Sub
 
-    Private Sub tscmbVariable_Click(sender As System.Object, e As System.EventArgs) Handles cmbVariable.SelectedIndexChanged
+    Private Sub cmbVariable_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbVariable.SelectedIndexChanged
         ' IVar is filled from index 1 in Populate, so the zero-based combo index is shifted up by
         ' one.
         Jvar = IVar(cmbVariable.SelectedIndex + 1)
@@ -380,10 +380,10 @@ Partial Public Class frmParent
 
     ''' <summary>
     ''' Statistics 3 and 4 are only shown for the outflow term. If another term is selected, moving
-    ''' cmbTermx to the outflow entry raises cmbTerm_Click, which refills the table, so FillTable is
+    ''' cmbTermx to the outflow entry raises cmbTermx_SelectedIndexChanged, which refills the table, so FillTable is
     ''' called directly only when no switch happens.
     ''' </summary>
-    Private Sub tscmbReport_Click(sender As System.Object, e As System.EventArgs) Handles cmbReport.SelectedIndexChanged
+    Private Sub cmbReport_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbReport.SelectedIndexChanged
         Jstat = cmbReport.SelectedIndex + 1
         Jterm = cmbTermx.SelectedIndex + 1
         If Jstat = 3 Or Jstat = 4 Then
@@ -397,7 +397,7 @@ Partial Public Class frmParent
         End If
     End Sub
 
-    Private Sub cmbTerm_Click(sender As System.Object, e As System.EventArgs) Handles cmbTermx.SelectedIndexChanged
+    Private Sub cmbTermx_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbTermx.SelectedIndexChanged
         Jterm = cmbTermx.SelectedIndex + 1
         FillTable()
     End Sub
@@ -406,7 +406,7 @@ Partial Public Class frmParent
     ''' The table is refilled whenever the decimals value changes, by the arrows or typed in. The
     ''' value is also set while the form is built, before there are results to fill it with.
     ''' </summary>
-    Private Sub NumericUpDown1_ValueChanged_1(sender As System.Object, e As System.EventArgs) Handles numDecimals.ValueChanged
+    Private Sub numDecimals_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numDecimals.ValueChanged
         If HasRun Then FillTable()
     End Sub
 

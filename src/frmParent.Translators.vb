@@ -409,7 +409,7 @@ Partial Public Class frmParent
     End Sub
 #End Region
 	
-    Private Sub mnuTributaryAreas_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles mnuTributaryAreas.Click
+    Private Sub mnuTributaryAreas_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuTributaryAreas.Click
         ListTributaries()
         ViewOutputSheet()
 

@@ -92,7 +92,7 @@ Partial Public Class frmWQComponents
   ''' Back up the case before anything is edited, so Cancel, or giving up after errors on OK, can
   ''' restore it with CaseBackup(1).
   ''' </summary>
-  Private Sub frmET_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub frmWQComponents_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Call CaseBackup(0)
     NErrors = 0
     Call AssignValues()
