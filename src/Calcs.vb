@@ -878,15 +878,15 @@ traget:
                     DyExcel(ip1, 5) = Snow 'snowfall
                     Hp(ip1, 7) = MAx(0, d1.DyHr(0, TraceTerm(1))) 'flow
                     ' 1 ac-ft/hr = 43560 ft3 / 3600 s, about 12.1 cfs.
-                    Hp(ip1, 8) = MAx(d1.DyHr(0, TraceTerm(1)) * 12.1, 0)
+                    Hp(ip1, 8) = MAx(d1.DyHr(0, TraceTerm(1)) * FlowConvert, 0)
                     Hp2(ip1, 7) = MAx(0, d1.DyHr(0, TraceTerm(2))) 'flow
-                    Hp2(ip1, 8) = MAx(d1.DyHr(0, TraceTerm(2)) * 12.1, 0)
+                    Hp2(ip1, 8) = MAx(d1.DyHr(0, TraceTerm(2)) * FlowConvert, 0)
 
                     For j = 1 To Nvar
 
                         i = IVar(j)
-                        Hp(ip1, icols0 + j) = MAx(0, d1.DyHr(i, TraceTerm(1)) * 2.718) 'load
-                        Hp2(ip1, icols0 + j) = MAx(0, d1.DyHr(i, TraceTerm(2)) * 2.718) 'load
+                        Hp(ip1, icols0 + j) = MAx(0, d1.DyHr(i, TraceTerm(1)) * LoadConvert) 'load
+                        Hp2(ip1, icols0 + j) = MAx(0, d1.DyHr(i, TraceTerm(2)) * LoadConvert) 'load
 
                         If d1.DyHr(0, TraceTerm(1)) > 0 Then
                             Hp(ip1, icols0 + Nvar + j) = d1.DyHr(i, TraceTerm(1)) / d1.DyHr(0, TraceTerm(1))
@@ -910,15 +910,15 @@ traget:
                     DyExcel(ip1, 5) = dsnoW
                     Hp(ip1, 7) = MAx(0, d1.DyDay(0, TraceTerm(1))) 'flow
                     ' Daily volume is spread over 24 hours before converting to cfs.
-                    Hp(ip1, 8) = MAx(d1.DyDay(0, TraceTerm(1)) * 12.1 / 24, 0)
+                    Hp(ip1, 8) = MAx(d1.DyDay(0, TraceTerm(1)) * FlowConvert / 24, 0)
                     Hp2(ip1, 7) = MAx(0, d1.DyDay(0, TraceTerm(2))) 'flow
-                    Hp2(ip1, 8) = MAx(d1.DyDay(0, TraceTerm(2)) * 12.1 / 24, 0)
+                    Hp2(ip1, 8) = MAx(d1.DyDay(0, TraceTerm(2)) * FlowConvert / 24, 0)
 
                     For j = 1 To Nvar
 
                         i = IVar(j)
-                        Hp(ip1, icols0 + j) = MAx(0, d1.DyDay(i, TraceTerm(1)) * 2.718)
-                        Hp2(ip1, icols0 + j) = MAx(0, d1.DyDay(i, TraceTerm(2)) * 2.718)
+                        Hp(ip1, icols0 + j) = MAx(0, d1.DyDay(i, TraceTerm(1)) * LoadConvert)
+                        Hp2(ip1, icols0 + j) = MAx(0, d1.DyDay(i, TraceTerm(2)) * LoadConvert)
 
                         If d1.DyDay(0, TraceTerm(1)) > 0 Then
                             Hp(ip1, icols0 + Nvar + j) = d1.DyDay(i, TraceTerm(1)) / d1.DyDay(0, TraceTerm(1))

@@ -269,7 +269,7 @@ Public Class clsWatershed
                                 ' as a rate.
                                 xqpag = (xi + xdep * Deltat - Acc(k, j)) * Ratv(x, xhr) / Deltat
                             End If
-                            x3 = (.Cimp * Qimp(j) / 12 + xqpag / 2.718) * Fimp(j) * Fqual(j)
+                            x3 = (.Cimp * Qimp(j) / 12 + xqpag / LoadConvert) * Fimp(j) * Fqual(j)
                             ' The impervious load splits into runoff and percolation by the same
                             ' fraction i(j) as the flow.
                             e += x3 * i(j)

@@ -625,7 +625,7 @@ Public Class clsDevice
                     J = 1
                     Elev(1) = Ebase
                     Area(1) = Abot
-                    Qo(1, 1) = Abot * Wpinf * 12.1 / 12
+                    Qo(1, 1) = Abot * Wpinf * FlowConvert / 12
                     Sumar = Vperm * 2
                     V = Abot + Aperm
                     Pd = Ratv(Sumar, V)
@@ -641,7 +641,7 @@ Public Class clsDevice
                         Zin = Aperm
                         A = Aperm
                         Wpp = Elev(J)
-                        Qo(J, 1) = Zin * Wpinf * 12.1 / 12
+                        Qo(J, 1) = Zin * Wpinf * FlowConvert / 12
                     End If
                     Sumar = Vflood * 2
                     V = Aflood + A
@@ -715,12 +715,12 @@ Public Class clsDevice
                                 End If
                             Case 4 'use
                                 If Tdrain > 0 Then
-                                    Qo(I, 2) = 3 * Area(I) * H / Tdrain * 12.1
+                                    Qo(I, 2) = 3 * Area(I) * H / Tdrain * FlowConvert
                                 Else
                                     Qo(I, 2) = 0
                                 End If
                         End Select
-                        Qo(I, 1) = (((Area(I) - Zin) * Rinf) + (Zin * Wpinf)) * 12.1 / 12
+                        Qo(I, 1) = (((Area(I) - Zin) * Rinf) + (Zin * Wpinf)) * FlowConvert / 12
                     Next I
                 Case 2 'storage
                     J = 1
@@ -735,7 +735,7 @@ Public Class clsDevice
                         H = Shave + (Dqd * (I - 2))
                         Elev(I) = Ebase + H
                         Area(I) = Abot + (Slp * H)
-                        Qo(I, 1) = (Rinf * Area(I)) / 12 * 12.1
+                        Qo(I, 1) = (Rinf * Area(I)) / 12 * FlowConvert
                     Next I
                 Case 3 'swale
                     ' A swale's overflow goes wherever its normal outlet goes.
@@ -749,7 +749,7 @@ Public Class clsDevice
                         H = Shave + (Dqd * (I - 2))
                         Elev(I) = Ebase + H
                         Area(I) = Area(1) + (Slp * H)
-                        Qo(I, 1) = (Rinf * Area(I)) / 12 * 12.1
+                        Qo(I, 1) = (Rinf * Area(I)) / 12 * FlowConvert
 
 
                         At0 = (Bwidth + (Sidesl * H)) * H
@@ -979,8 +979,8 @@ Public Class clsDevice
         Dy(0, 14) = Dy(0, 14) + VLast - VFirst
         Elmax = MAx(Elmax, EMean)
         Elmin = MIn(Elmin, EMean)
-        Qomax = MAx(Qomax, 12.1 * (Qout(2) + Qout(3)))
-        Qimax = MAx(Qimax, 12.1 * (Qin(1) + Qin(2)))
+        Qomax = MAx(Qomax, FlowConvert * (Qout(2) + Qout(3)))
+        Qimax = MAx(Qimax, FlowConvert * (Qin(1) + Qin(2)))
         ' Time counts as wet only while the level is more than 0.0833 above Ebase.
         If EMean - Ebase > 0.0833 Then Fwet = Fwet + Calcs.Deltat
     End Sub
@@ -1225,10 +1225,10 @@ Public Class clsDevice
                 '       reduced to volmin
                 Qout(K) = 0
             Else
-                Qout(K) = (((1.0 - Wt) * Qo(I, K)) + (Wt * Qo(J, K))) / 12.1
+                Qout(K) = (((1.0 - Wt) * Qo(I, K)) + (Wt * Qo(J, K))) / FlowConvert
                 ' Tder is the slope of this segment's rating in volume per step, divided by 12.1
                 ' like Qout so both are in the same units.
-                Tder = ((Qo(J, K) - Qo(I, K)) / (Volu(J) - Volu(I))) / 12.1
+                Tder = ((Qo(J, K) - Qo(I, K)) / (Volu(J) - Volu(I))) / FlowConvert
                 SUMK = SUMK + Tder
                 ' sumoUt collects the constant part: inflow minus each open outlet's rate plus
                 ' slope*vderiV, so the K terms cancel back to Qout(K) at V = vderiV.
@@ -1392,10 +1392,10 @@ Public Class clsDevice
         W(3) = Dy(0, j)
         W(4) = Dy(kk, j)
         If j < 13 Then W(5) = Ratv(W(4), W(3))
-        W(4) = W(4) * 2.718
+        W(4) = W(4) * LoadConvert
         W(6) = W(4) / Nint * 24 * 365.25
         W(7) = W(4) / Nint
-        W(8) = W(3) * 12.1 / Nint
+        W(8) = W(3) * FlowConvert / Nint
         W(9) = Qomax
         W(10) = Elmax
     End Sub
@@ -1423,8 +1423,8 @@ Public Class clsDevice
         Calcs.Storm(0).Read()
         Hydro(1) = Dy(0, 9)
         Hydro(2) = Dy(0, OutflowTerm)
-        Hydro(3) = Dy(0, 9) * 12.1 / Nint
-        Hydro(4) = (Dy(0, OutflowTerm) * 12.1) / Nint
+        Hydro(3) = Dy(0, 9) * FlowConvert / Nint
+        Hydro(4) = (Dy(0, OutflowTerm) * FlowConvert) / Nint
         Hydro(5) = Qimax
         Hydro(6) = Qomax
         Hydro(7) = Elmin
@@ -1440,7 +1440,7 @@ Public Class clsDevice
             Hydro(15) = ((((12.0# * Qimax) * 3600) / 43560) / Hydro(13))
             ' Sediment figures need a nonzero area at the peak level and a TSS variable.
             If ((Hydro(13) > 0 And TSSvar > 0) And IdType < 5) Then
-                Hydro(16) = (((2.718 * Dy(TSSvar, 13)) / 2000) / Nint) * 365.25 * 24 / Hydro(13)
+                Hydro(16) = (((LoadConvert * Dy(TSSvar, 13)) / 2000) / Nint) * 365.25 * 24 / Hydro(13)
                 Hydro(17) = Hydro(13) * Hydro(16) / SedimentDensity
                 Hydro(18) = (Hydro(16) / SedimentDensity) * 27 * 12 / 43560
             End If

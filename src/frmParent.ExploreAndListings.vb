@@ -75,7 +75,7 @@ Partial Public Class frmParent
                         dr = Dset.NewRow
                         dr(0) = Mlab(i)
                         dr(1) = Format(Dv.Dy(0, i), Form1)
-                        dr(2) = Format(Dv.Dy(Jvar, i) * 2.718, Form1)
+                        dr(2) = Format(Dv.Dy(Jvar, i) * LoadConvert, Form1)
                         ' The concentration cell stays empty unless the term carries a
                         ' concentration and the flow-weighted mean is positive.
                         If TermHasConc(i) And Dv.FWMConc(Jvar, i) > 0 Then dr(3) = Format(Dv.FWMConc(Jvar, i), Form1)
@@ -84,7 +84,7 @@ Partial Public Class frmParent
                         dr(4) = Format(Dv.Dy(0, i) * 43560.0 / Nint / 3600.0, Form1)
                         ' The load is divided by Nint and scaled by 24 * 365.25 = 8766; with Nint
                         ' = 8766 this column equals the Load lbs column.
-                        dr(5) = Format(Dv.Dy(Jvar, i) * 2.718 / Nint * 24.0 * 365.25, Form1)
+                        dr(5) = Format(Dv.Dy(Jvar, i) * LoadConvert / Nint * 24.0 * 365.25, Form1)
                         Dset.Rows.Add(dr)
                     End If
                 Next
@@ -254,11 +254,11 @@ KeepGoing2:
                     dr = Dset.NewRow
                     dr(0) = D8.DLab
                     dr(1) = Format(D8.Dy(0, Jterm), Form1)
-                    dr(2) = Format(D8.Dy(Jvar, Jterm) * 2.718, Form1)
+                    dr(2) = Format(D8.Dy(Jvar, Jterm) * LoadConvert, Form1)
                     If TermHasConc(Jterm) And D8.FWMConc(Jvar, Jterm) > 0 Then dr(3) = Format(D8.FWMConc(Jvar, Jterm), Form1)
 
                     dr(4) = Format(D8.Dy(0, Jterm) * 43560.0 / Nint / 3600.0, Form1)
-                    dr(5) = Format(D8.Dy(Jvar, Jterm) * 2.718 / Nint * 24.0 * 365.25, Form1)
+                    dr(5) = Format(D8.Dy(Jvar, Jterm) * LoadConvert / Nint * 24.0 * 365.25, Form1)
 
                     Dset.Rows.Add(dr)
                     D8 = Nothing

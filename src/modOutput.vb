@@ -1011,7 +1011,7 @@ gotonxt:
                         If io = 0 Then
                             txt(i, 10 + m) = c.FWMConc(IVar(m), OutflowTerm)
                         Else
-                            txt(i, 10 + m) = c.Dy(IVar(m), OutflowTerm) * (2.718)
+                            txt(i, 10 + m) = c.Dy(IVar(m), OutflowTerm) * LoadConvert
                         End If
                     Next
                     c = Nothing
@@ -1084,7 +1084,7 @@ writeout:
                             If io = 0 Then
                                 txt(10 + m) = c.FWMConc(IVar(m), OutflowTerm)
                             Else
-                                txt(10 + m) = c.Dy(IVar(m), OutflowTerm) * (2.718)
+                                txt(10 + m) = c.Dy(IVar(m), OutflowTerm) * LoadConvert
                             End If
                         Next
                         c = Nothing
@@ -1134,7 +1134,7 @@ writeout:
                     ' Mean outflow in cfs from the volume in acre-ft over Nint hours: 43560 ft³ /
                     ' 3600 s ≈ 12.1 cfs per ac-ft/hr. For example, 121 ac-ft over 100 hours gives
                     ' 121 × 12.1 / 100 ≈ 14.6 cfs.
-                    txt(i, 2) = c.Dy(0, OutflowTerm) * 12.1 / Nint
+                    txt(i, 2) = c.Dy(0, OutflowTerm) * FlowConvert / Nint
                     txt(i, 3) = c.Dy(0, OutflowTerm)
                     For v = 1 To Nvar
                         Select Case k
@@ -1142,7 +1142,7 @@ writeout:
                                 txt(i, 3 + v) = c.FWMConc(IVar(v), OutflowTerm)
 
                             Case 2
-                                txt(i, 3 + v) = c.Dy(IVar(v), OutflowTerm) * (2.718)
+                                txt(i, 3 + v) = c.Dy(IVar(v), OutflowTerm) * LoadConvert
 
                             Case 3
                                 txt(i, 3 + v) = c.Removal(IVar(v))
@@ -1196,7 +1196,7 @@ writeout:
                 txt(j, 1) = c.Elmax
                 txt(j, 2) = c.Qimax
                 txt(j, 3) = c.Qomax
-                txt(j, 4) = c.Dy(0, OutflowTerm) * 12.1 / Nint
+                txt(j, 4) = c.Dy(0, OutflowTerm) * FlowConvert / Nint
                 txt(j, 5) = c.Dy(0, OutflowTerm)
                 For k = 1 To Nvar
                     txt(j, 5 + k) = c.FWMConc(IVar(k), OutflowTerm)
