@@ -146,8 +146,8 @@ Module modExcel
     End Sub
 
     Sub ViewSheet(ByRef sheeTname As String)
-        SheetCopy(sheeTname)
         If Not ExcelIsOK() Then Exit Sub
+        SheetCopy(sheeTname)
         If OutputMode = 2 Then
             Wko.Activate()
             CleanWorkbook()

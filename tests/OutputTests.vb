@@ -72,6 +72,14 @@ Public Class OutputTests
     End Sub
 
     <Fact>
+    Public Sub HourlyListingReopensAnOutputWorkbookThatWasClosed()
+        RunDemo("mnuRunTracedHourly")
+        ProgramFixture.Run(Sub() modExcel.Wko.Close())
+        Assert.Empty(ProgramFixture.Click(ProgramFixture.Main.mnuHourlyInflows))
+        ProgramFixture.Run(Sub() Assert.True(ProgramFixture.Main.txtOutput.Lines.Length > 5))
+    End Sub
+
+    <Fact>
     Public Sub ListAllInWorkbookModeIsSavedToTheChosenFile()
         Dim file = Work & "all_output.xlsm"
         RunDemo("mnuRunTracedHourly")
