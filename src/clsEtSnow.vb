@@ -76,10 +76,10 @@ Public Class clsEtSnow
         Tamc3 = 32
         Igs(1) = 5
         Igs(2) = 9
-        Pcut1(1) = 1.4
-        Pcut1(2) = 2.1
-        Pcut2(1) = 0.5
-        Pcut2(2) = 1.1
+        Pcut1(1) = 0.5
+        Pcut1(2) = 1.4
+        Pcut2(1) = 1.1
+        Pcut2(2) = 2.1
     End Sub
     ''' <summary>
     ''' Field order and line breaks must match Read: ETcal, one line per month with Cover, Airt and
@@ -175,8 +175,8 @@ Public Class clsEtSnow
             ElseIf Prec5 < .Pcut1(isg) Then
                 ' conditions for method1 - season
                 F2 = Prec5 / .Pcut1(isg)
-                ' Below Pcut1 the weight moves linearly from F1 to F2: with Pcut1 = 2.1 and Prec5
-                ' = 0.7, F2 = 0.333 and F1 = 0.667.
+                ' Below Pcut1 the weight moves linearly from F1 to F2: with Pcut1 = 1.4 and Prec5
+                ' = 0.7, F2 = 0.5 and F1 = 0.5.
                 F1 = 1 - F2
                 F3 = 0
             ElseIf Prec5 < .Pcut2(isg) Then

@@ -49,4 +49,20 @@ Public Class CaseTests
                                        End Sub)
         Assert.Contains(shown, Function(s) s.Contains("Precip Scale Factor = 0"))
     End Sub
+
+    <Fact>
+    Public Sub ShippedCutoffsShiftTheMoistureWeightsFromAmcIIToAmcIII()
+        ProgramFixture.Run(Sub()
+                               P8Case.CaseRead(ProgramFixture.WorkFolder & modMain.DefaultFile)
+                               Dim et = P8Case.EtSnow
+                               ' A warm July day whose five-day rain lies halfway between the growing
+                               ' season's AMC-II and AMC-III cutoffs.
+                               modMain.Imo = 7 : Calcs.Iday = 1 : Calcs.T5(0) = 70 : Calcs.Smelt = 0
+                               Array.Clear(Calcs.P5, 0, Calcs.P5.Length)
+                               Calcs.P5(1) = (et.Pcut1(2) + et.Pcut2(2)) / 2
+                               et.AMCCalc()
+                               Assert.Equal(0.0, Calcs.F1)
+                               Assert.Equal(0.5, Calcs.F3, 6)
+                           End Sub)
+    End Sub
 End Class
