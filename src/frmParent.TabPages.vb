@@ -434,9 +434,9 @@ Partial Public Class frmParent
         InitializeVariableIndex()
         IsPop = True
         Dim J As Integer
-        ' Both conditions are needed to exit: a zero count alone does not stop the fill unless Ier
-        ' is also set.
-        If (Nvar = 0 Or nuTerms = 0 Or NdevM = 0) Then If Ier Then Exit Sub
+        ' With nothing to list the lists are left as they are, and IsPop stays set so that
+        ' FillTable does nothing either.
+        If (Nvar = 0 Or nuTerms = 0 Or NdevM = 0) Then Exit Sub
 
         Jdev = 1
         Jvar = 1
