@@ -32,7 +32,7 @@ Module modUtilities
 
     Sub DeleteRows(ByVal dt As DataTable)
         Dim row As DataRow
-        For Each row In dt.Rows
+        For Each row In dt.Select()
             row.Delete()
         Next
     End Sub
@@ -197,7 +197,7 @@ L0:
     End Function
 
     ' Format # with variable field size
-    Public Function FormatF(ByRef xx As Double, ByRef fs As Double) As String
+    Public Function FormatF(ByRef xx As Double, ByRef fs As String) As String
         Dim i1, i2 As Integer
         i1 = Len(fs)
         FormatF = VB6.Format(xx, fs)
