@@ -23,9 +23,9 @@ Public Class clsEtSnow
     Public Igs(2) As Integer ' values: index 1 gives start growing season month number;
     ' index 2 gives end growing season month number
     Public Pcut1(2) As Double ' precip amount, inches, for winter (index1) and growing season (index 2)
-    ' above which soil is completely saturated even in worst situation
+    ' at which the curve number reaches AMC-II
     Public Pcut2(2) As Double ' upper level of probable saturation - for winter and growing season
-    ' precip (inches) .gt. Pcut2 means saturation when starting from fc
+    ' precip (inches) .gt. Pcut2 means saturation (AMC-III)
     Public Function IsValid() As Boolean
         ' Valid only if no error is posted during this call, since the count is compared with
         ' NErrors on entry. The growing-season start month must lie in 1 to 12.
